@@ -1,6 +1,17 @@
 Namespace GTA_V_Solo_Public_Session
 Public Class Form5
 
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ' The setup buttons go first, so that the block/allow checks let a saved choice through.
+        RadioButton3.Checked = My.Settings.SetupFirewall = "True"
+        RadioButton4.Checked = My.Settings.SetupFirewall = "False"
+        CheckBox2.Checked = My.Settings.RemoveFirewall
+        CheckBox1.Checked = My.Settings.RememberSaveIP
+        RadioButton1.Checked = My.Settings.BlockAllow = "True"
+        RadioButton2.Checked = My.Settings.BlockAllow = "False"
+    End Sub
+
     ''' <summary>
     ''' Resets the controls only; nothing is stored until Save and Close. With every radio button
     ''' cleared, both choices are saved as empty strings.
