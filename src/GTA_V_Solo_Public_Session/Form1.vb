@@ -10,13 +10,14 @@ Public Class Form1
         If My.Settings.SetupFirewall = "True" Or My.Settings.SetupFirewall = "False" Then
             RemoveFirewallRules()
             Dim Policy As INetFwPolicy2 = CreateObject("HNetCfg.FwPolicy2")
+            Dim Addresses As String = RemoteAddresses()
             For Each Direction As NET_FW_RULE_DIRECTION_ In {NET_FW_RULE_DIRECTION_.NET_FW_RULE_DIR_IN, NET_FW_RULE_DIRECTION_.NET_FW_RULE_DIR_OUT}
                 Dim Rule As INetFwRule2 = CreateObject("HNetCfg.FWRule")
                 Rule.Name = RuleName(Direction)
                 Rule.Description = "Limits the game's session port to the whitelisted friends."
                 Rule.Protocol = 17
                 Rule.LocalPorts = "6672"
-                Rule.RemoteAddresses = RemoteAddresses()
+                Rule.RemoteAddresses = Addresses
                 Rule.Direction = Direction
                 Rule.Enabled = True
                 Rule.Grouping = Text
