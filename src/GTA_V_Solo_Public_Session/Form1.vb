@@ -15,13 +15,13 @@ Public Class Form1
                 Dim Rule As INetFwRule2 = CreateObject("HNetCfg.FWRule")
                 Rule.Name = RuleName(Direction)
                 Rule.Description = "Limits the game's session port to the whitelisted friends."
-                Rule.Protocol = 17
+                Rule.Protocol = Net.Sockets.ProtocolType.Udp
                 Rule.LocalPorts = "6672"
                 Rule.RemoteAddresses = Addresses
                 Rule.Direction = Direction
                 Rule.Enabled = True
                 Rule.Grouping = Text
-                Rule.Profiles = 2147483647
+                Rule.Profiles = Integer.MaxValue
                 If My.Settings.BlockAllow = "True" Then
                     Rule.Action = NET_FW_ACTION_.NET_FW_ACTION_BLOCK
                 Else
@@ -85,7 +85,7 @@ Public Class Form1
             End If
             First = Address + 1
         Next
-        If First <= 4294967295L Then
+        If First <= UInteger.MaxValue Then
             Ranges.Add(ToIP(First) & "-255.255.255.255")
         End If
         Return String.Join(",", Ranges)
