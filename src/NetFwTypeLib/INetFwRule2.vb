@@ -81,7 +81,7 @@ Namespace NetFwTypeLib
 
         ''' <summary>
         ''' Gets or sets the Action property of the rule object.
-        ''' <para>Retrieves or sets the action action to be processed. If the rule
+        ''' <para>Retrieves or sets the action to be processed. If the rule
         ''' criteria are met, then the action will be taken (allowed traffic or
         ''' blocked traffic).</para>
         ''' </summary>
